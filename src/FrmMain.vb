@@ -49,7 +49,7 @@ Public Class FrmMain
                 Dim tmpip As String = pnl.Controls(0).Text
 
                 '아이피가 입력되어있고 전송확인후 판단
-                If tmpip <> "" AndAlso TestSend("203.0.113." & tmpip) = True Then
+                If tmpip <> "" AndAlso TestSend(My.Settings.ServerIpPrefix & tmpip) = True Then
                     pnl.BackColor = Color.SteelBlue
                 Else
                     pnl.BackColor = Color.Red
@@ -187,7 +187,7 @@ Public Class FrmMain
 
         ' The typed text is used as a full address. If it cannot be parsed, the exception reaches
         ' TestSend, which shows it and returns False.
-        Dim tmpip = InputBox("체크할 서버의 IP를 입력하세요.", "서버IP입력", "203.0.113.87")
+        Dim tmpip = InputBox("체크할 서버의 IP를 입력하세요.", "서버IP입력", My.Settings.ServerIpPrefix & "87")
         If tmpip = "" Then Exit Sub
 
         '전송확인후 판단
