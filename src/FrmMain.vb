@@ -10,6 +10,9 @@ Public Class FrmMain
     '포트
     Public Const SEVERPORT = 50004
 
+    '수신대기시간(ms)
+    Const m_gRecTimeout = 5000
+
     Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '=======================================================
@@ -125,6 +128,7 @@ Public Class FrmMain
         ' Create a TcpClient.
         Try
             client = New TcpClient
+            client.ReceiveTimeout = m_gRecTimeout
 
             ' Connect blocks the UI thread, so servers are checked one after another.
             client.Connect(New IPEndPoint(AddressIP, SEVERPORT))

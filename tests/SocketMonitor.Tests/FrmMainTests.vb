@@ -38,10 +38,18 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub CheckCallReturnsTheRepliesTextOrAnError()
+        ' 127.0.0.88 takes the connection but never answers.
+        Dim silent As New TcpListener(IPAddress.Parse("127.0.0.88"), FrmMain.SEVERPORT)
+        silent.Start()
         Using form As New FrmMain
             Assert.Equal("good", form.GetSQLResult(CheckMessage, "127.0.0.87"))
             Assert.StartsWith("e", form.GetSQLResult(CheckMessage, "127.0.0.69"))
+
+            Dim silentCheck = Threading.Tasks.Task.Run(Function() form.GetSQLResult(CheckMessage, "127.0.0.88"))
+            Assert.True(silentCheck.Wait(20000))
+            Assert.StartsWith("e", silentCheck.Result)
         End Using
+        silent.Stop()
     End Sub
 
     <Fact>
