@@ -8,7 +8,7 @@ Public Class FrmMain
     Const m_gRecBufSize = 1024
 
     '포트
-    Public Const SEVERPORT = 50004
+    Public Const SERVERPORT = 50004
 
     '수신대기시간(ms)
     Const m_gRecTimeout = 5000
@@ -131,7 +131,7 @@ Public Class FrmMain
             client.ReceiveTimeout = m_gRecTimeout
 
             ' Connect blocks the UI thread, so servers are checked one after another.
-            client.Connect(New IPEndPoint(AddressIP, SEVERPORT))
+            client.Connect(New IPEndPoint(AddressIP, SERVERPORT))
 
             ' Get a client stream for reading and writing.
             Stream = client.GetStream()

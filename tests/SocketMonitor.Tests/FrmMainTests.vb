@@ -39,7 +39,7 @@ Public Class FrmMainTests
     <Fact>
     Public Sub CheckCallReturnsTheRepliesTextOrAnError()
         ' 127.0.0.88 takes the connection but never answers.
-        Dim silent As New TcpListener(IPAddress.Parse("127.0.0.88"), FrmMain.SEVERPORT)
+        Dim silent As New TcpListener(IPAddress.Parse("127.0.0.88"), FrmMain.SERVERPORT)
         silent.Start()
         Using form As New FrmMain
             Assert.Equal("good", form.GetSQLResult(CheckMessage, "127.0.0.87"))
