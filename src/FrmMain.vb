@@ -124,7 +124,7 @@ Public Class FrmMain
         Dim Stream As Stream = Nothing
 
         '서버주소는 조작함수에 있음 (서버가 현재 이동중 + 리부트 때문)
-        Dim AddressIP As IPAddress = IPAddress.Parse(IP.ToString)
+        Dim AddressIP As IPAddress = IPAddress.Parse(IP)
         ' Create a TcpClient.
         Try
             client = New TcpClient
@@ -138,7 +138,7 @@ Public Class FrmMain
 
             SendMsg = SendMsg & ChrW(3)    'ETX(3) 설정
             ' Encoding.Default is the system ANSI code page.
-            sendBytes = System.Text.Encoding.Default.GetBytes(SendMsg.ToCharArray)   '전송할 문자열을 바이트배열로
+            sendBytes = System.Text.Encoding.Default.GetBytes(SendMsg)   '전송할 문자열을 바이트배열로
 
             ' Send the message to the connected TcpServer. 
             Stream.Write(sendBytes, 0, sendBytes.Length)
